@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 ''' <summary>
 ''' Controls are created in the designer half of this partial class; change the layout there.
 ''' </summary>

@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 ''' <summary>Drives the Bookmarks window as a user does, under Xvfb; each test starts with no saved bookmarks.</summary>
 Public Class BookmarksTests
     Public Sub New()
