@@ -24,14 +24,14 @@ Partial Class Bookmarks
     Private Sub InitializeComponent()
         Me.addbut = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.book2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BookmarksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.book1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
-        Me.del2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.book2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.del1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DeleteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.del2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.bookbox = New System.Windows.Forms.ListBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -50,19 +50,19 @@ Partial Class Bookmarks
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.book2})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BookmarksToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(315, 24)
         Me.MenuStrip1.TabIndex = 1
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'book2
+        'BookmarksToolStripMenuItem
         '
-        Me.book2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.book1, Me.del2})
-        Me.book2.Name = "book2"
-        Me.book2.Size = New System.Drawing.Size(78, 20)
-        Me.book2.Text = "Bookmarks"
+        Me.BookmarksToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.book1, Me.book2})
+        Me.BookmarksToolStripMenuItem.Name = "BookmarksToolStripMenuItem"
+        Me.BookmarksToolStripMenuItem.Size = New System.Drawing.Size(78, 20)
+        Me.BookmarksToolStripMenuItem.Text = "Bookmarks"
         '
         'book1
         '
@@ -98,12 +98,12 @@ Partial Class Bookmarks
         Me.TextBox2.TabIndex = 1
         Me.TextBox2.Text = "Url"
         '
-        'del2
+        'book2
         '
-        Me.del2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeleteToolStripMenuItem})
-        Me.del2.Name = "del2"
-        Me.del2.Size = New System.Drawing.Size(152, 22)
-        Me.del2.Text = "empty"
+        Me.book2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.del2})
+        Me.book2.Name = "book2"
+        Me.book2.Size = New System.Drawing.Size(152, 22)
+        Me.book2.Text = "empty"
         '
         'del1
         '
@@ -111,11 +111,11 @@ Partial Class Bookmarks
         Me.del1.Size = New System.Drawing.Size(152, 22)
         Me.del1.Text = "Delete"
         '
-        'DeleteToolStripMenuItem
+        'del2
         '
-        Me.DeleteToolStripMenuItem.Name = "DeleteToolStripMenuItem"
-        Me.DeleteToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.DeleteToolStripMenuItem.Text = "Delete"
+        Me.del2.Name = "del2"
+        Me.del2.Size = New System.Drawing.Size(152, 22)
+        Me.del2.Text = "Delete"
         '
         'bookbox
         '
@@ -168,11 +168,11 @@ Partial Class Bookmarks
     End Sub
     Friend WithEvents addbut As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents book2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BookmarksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents book1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents del1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents book2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents del2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox

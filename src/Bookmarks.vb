@@ -7,9 +7,9 @@ Public Class Bookmarks
     ''' <summary>The saved bookmarks, one a line, as the list shows them: name, " - ", address.</summary>
     Private ReadOnly BookmarksFile As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData, "bookmarks.txt")
 
-    Private Sub book2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles book2.Click
+    Private Sub BookmarksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BookmarksToolStripMenuItem.Click
         book1.Text = EntryName(0)
-        del2.Text = EntryName(1)
+        book2.Text = EntryName(1)
     End Sub
 
     Private Function EntryName(ByVal index As Integer) As String
@@ -25,7 +25,7 @@ Public Class Bookmarks
 
     Private Sub Bookmarks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If IO.File.Exists(BookmarksFile) Then bookbox.Items.AddRange(IO.File.ReadAllLines(BookmarksFile))
-        book2_Click(sender, e)
+        BookmarksToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -40,7 +40,7 @@ Public Class Bookmarks
         DeleteBookmark(0)
     End Sub
 
-    Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
+    Private Sub del2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles del2.Click
         DeleteBookmark(1)
     End Sub
 
@@ -58,6 +58,6 @@ Public Class Bookmarks
 
     Private Sub SaveBookmarks()
         IO.File.WriteAllLines(BookmarksFile, bookbox.Items.Cast(Of String)())
-        book2_Click(Me, EventArgs.Empty)
+        BookmarksToolStripMenuItem_Click(Me, EventArgs.Empty)
     End Sub
 End Class

@@ -38,9 +38,9 @@ Public Class BookmarksTests
             Assert.Equal("empty", window.book1.Text)
             Save(window, "Example", "http://example.com/")
             Assert.Equal({"Example - http://example.com/"}, window.bookbox.Items.Cast(Of String)())
-            Assert.Equal({"Example", "empty"}, {window.book1.Text, window.del2.Text})
+            Assert.Equal({"Example", "empty"}, {window.book1.Text, window.book2.Text})
             Save(window, "Second - one", "http://second.example/")
-            Assert.Equal("Second - one", window.del2.Text)
+            Assert.Equal("Second - one", window.book2.Text)
         End Using
     End Sub
 
@@ -60,10 +60,10 @@ Public Class BookmarksTests
             Save(window, "Two", "http://two.example/")
             Save(window, "Three", "http://three.example/")
             window.del1.PerformClick()
-            Assert.Equal({"Two", "Three"}, {window.book1.Text, window.del2.Text})
-            window.DeleteToolStripMenuItem.PerformClick()
-            Assert.Equal({"Two", "empty"}, {window.book1.Text, window.del2.Text})
-            window.DeleteToolStripMenuItem.PerformClick()
+            Assert.Equal({"Two", "Three"}, {window.book1.Text, window.book2.Text})
+            window.del2.PerformClick()
+            Assert.Equal({"Two", "empty"}, {window.book1.Text, window.book2.Text})
+            window.del2.PerformClick()
             Assert.Equal({"Two - http://two.example/"}, window.bookbox.Items.Cast(Of String)())
         End Using
     End Sub
@@ -81,7 +81,7 @@ Public Class BookmarksTests
             Save(window, "Two", "http://two.example/")
             window.Button2.PerformClick()
             Assert.Empty(window.bookbox.Items)
-            Assert.Equal({"empty", "empty"}, {window.book1.Text, window.del2.Text})
+            Assert.Equal({"empty", "empty"}, {window.book1.Text, window.book2.Text})
         End Using
         Using later = ShowBookmarks()
             Assert.Empty(later.bookbox.Items)
